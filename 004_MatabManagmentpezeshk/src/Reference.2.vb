@@ -96,7 +96,7 @@ Public Class SendSoapClient
     ''' The username and password go in the body of every request. Recipients are passed as a
     ''' list, and the service returns one string per call in the array result.
     ''' </summary>
-    Public Function SendSimpleSMS(ByVal username As String, ByVal password As String, ByVal [to] As pezeshk.ArrayOfString, ByVal from As String, ByVal text As String, ByVal isflash As Boolean) As pezeshk.ArrayOfString
+    Public Function SendSimpleSMS(ByVal username As String, ByVal password As String, ByVal [to] As ArrayOfString, ByVal from As String, ByVal text As String, ByVal isflash As Boolean) As ArrayOfString
         Dim inValue As pezeshk.SendSimpleSMSRequest = New pezeshk.SendSimpleSMSRequest
         inValue.Body = New pezeshk.SendSimpleSMSRequestBody
         inValue.Body.username = username
@@ -142,7 +142,7 @@ Public Class SendSoapClient
     ''' recId and status are sent with the request and then replaced by the service's values. If
     ''' the call throws, the caller's variables keep what they had before.
     ''' </summary>
-    Public Function SendSms(ByVal username As String, ByVal password As String, ByVal [to] As pezeshk.ArrayOfString, ByVal from As String, ByVal text As String, ByVal isflash As Boolean, ByVal udh As String, ByRef recId As pezeshk.ArrayOfLong, ByRef status() As Byte) As Integer
+    Public Function SendSms(ByVal username As String, ByVal password As String, ByVal [to] As ArrayOfString, ByVal from As String, ByVal text As String, ByVal isflash As Boolean, ByVal udh As String, ByRef recId As ArrayOfLong, ByRef status() As Byte) As Integer
         Dim inValue As pezeshk.SendSmsRequest = New pezeshk.SendSmsRequest
         inValue.Body = New pezeshk.SendSmsRequestBody
         inValue.Body.username = username
@@ -194,7 +194,7 @@ Public Class SendSoapClient
     ''' </summary>
     Public Function GetCredit(ByVal username As String, ByVal password As String) As Double
         Dim inValue As pezeshk.GetCreditRequest = New pezeshk.GetCreditRequest
-        inValue.Body = New pezeshk.GetCreditRequestBody
+        inValue.Body = New GetCreditRequestBody
         inValue.Body.username = username
         inValue.Body.password = password
         Dim retVal As pezeshk.GetCreditResponse = CType(Me,pezeshk.SendSoap).GetCredit(inValue)
@@ -252,7 +252,7 @@ Public Class SendSoapClient
     ''' This returns the same kind of status lookup as GetMultiDelivery, but as strings instead
     ''' of bytes.
     ''' </summary>
-    Public Function GetMultiDelivery2(ByVal recId As String) As pezeshk.ArrayOfString
+    Public Function GetMultiDelivery2(ByVal recId As String) As ArrayOfString
         Dim inValue As pezeshk.GetMultiDelivery2Request = New pezeshk.GetMultiDelivery2Request
         inValue.Body = New pezeshk.GetMultiDelivery2RequestBody
         inValue.Body.recId = recId
@@ -270,7 +270,7 @@ Public Class SendSoapClient
     ''' </summary>
     Public Function GetInboxCount(ByVal username As String, ByVal password As String, ByVal isRead As Boolean) As Integer
         Dim inValue As pezeshk.GetInboxCountRequest = New pezeshk.GetInboxCountRequest
-        inValue.Body = New pezeshk.GetInboxCountRequestBody
+        inValue.Body = New GetInboxCountRequestBody
         inValue.Body.username = username
         inValue.Body.password = password
         inValue.Body.isRead = isRead
@@ -287,7 +287,7 @@ Public Class SendSoapClient
     ''' location, from, index and count are forwarded unchanged. Any filtering or paging of the
     ''' returned MessagesBL array is done by the service, not here.
     ''' </summary>
-    Public Function getMessages(ByVal username As String, ByVal password As String, ByVal location As Integer, ByVal from As String, ByVal index As Integer, ByVal count As Integer) As pezeshk.MessagesBL()
+    Public Function getMessages(ByVal username As String, ByVal password As String, ByVal location As Integer, ByVal from As String, ByVal index As Integer, ByVal count As Integer) As MessagesBL()
         Dim inValue As pezeshk.getMessagesRequest = New pezeshk.getMessagesRequest
         inValue.Body = New pezeshk.getMessagesRequestBody
         inValue.Body.username = username
