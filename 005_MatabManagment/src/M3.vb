@@ -10,7 +10,7 @@ Public Class m3
         ' Relative path, resolved against the current working directory rather than the executable
         ' folder; a missing file throws during Load.
         Dim dt As Byte() = System.IO.File.ReadAllBytes("sound\message.WAV")
-        AD.Play(dt, AudioPlayMode.Background)
+        AD.Play(New System.IO.MemoryStream(dt), AudioPlayMode.Background)
     End Sub
     Private Sub m2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 

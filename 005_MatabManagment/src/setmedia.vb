@@ -10,7 +10,7 @@ Public Class setmedia
         Dim buf() As Byte
         ' Relative path, resolved against the current working directory.
         buf = File.ReadAllBytes("sound\message.WAV")
-        AD.Play(buf, AudioPlayMode.Background)
+        AD.Play(New MemoryStream(buf), AudioPlayMode.Background)
     End Sub
    
     Private Sub setmedia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

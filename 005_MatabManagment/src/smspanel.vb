@@ -147,9 +147,9 @@ Public Class smspanel
             etebar()
         End If
         If RadTreeView1.SelectedNode.Name = "smssendg" Then
-            ' This passes only when at least one list item is selected. Count is compared
+            ' This passes only when the list holds at least one number. Count is compared
             ' numerically with "0".
-            If ListBox1.SelectedItems.Count <= "0" Then
+            If ListBox1.Items.Count <= "0" Then
                 RadDesktopAlert1.ContentText = "لیست شماره تلفن ها را وارد نمائید"
                 RadDesktopAlert1.Show()
                 Exit Sub
@@ -166,9 +166,8 @@ Public Class smspanel
             Dim messId1 As Int32 = 0
             Dim messId() As String = Nothing
 
-            ' This local retval hides the class field. Recipients come from smsnumber split on
-            ' commas, as in the single send.
-            Dim retval As Integer = tre.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, smsnumber.Text.Split(","), txtsms.Text, False, String.Empty, messId1, messId)
+            ' This local retval hides the class field. Recipients are the numbers in the list.
+            Dim retval As Integer = tre.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, ListBox1.Items.Cast(Of String).ToArray(), txtsms.Text, False, String.Empty, messId1, messId)
             If retval = 1 AndAlso status IsNot Nothing Then
                 For i As Integer = 0 To status.Length - 1
                 Next
@@ -276,9 +275,9 @@ Public Class smspanel
 
 
     Private Sub txtsms_Leave(sender As System.Object, e As System.EventArgs) Handles txtsms.Leave
-        ' Convert.ToInt32 rounds half to even, so 200 characters gives 1, 240 gives 2 and 400
-        ' gives 2. The count updates only when the box loses focus, not on every keystroke.
-        smscn.Text = Convert.ToInt32((smscont.Text) / 160)
+        ' Every started 160 characters is one message, so 50 characters gives 1 and 200 gives 2.
+        ' The count updates only when the box loses focus, not on every keystroke.
+        smscn.Text = Math.Ceiling((smscont.Text) / 160)
 
     End Sub
 

@@ -224,6 +224,12 @@ Namespace Telerik.WinControls.UI
 
         Public Property ThemeName As String
 
+        Public Sub New()
+            ' Items that do not fit on one row wrap to the next instead of being hidden.
+            LayoutStyle = ToolStripLayoutStyle.Flow
+            AutoSize = False
+        End Sub
+
         Public Sub SetSpring(item As RadItem, spring As Boolean)
             item.AutoSize = Not spring
         End Sub
