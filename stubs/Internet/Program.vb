@@ -1,11 +1,6 @@
 ' Stand-in for the internet: a console program on 127.0.0.1 that answers every HTTP request with
 ' 200, so the panel's connection check (a request to www.bing.com through http_proxy) passes.
 ' Usage: Internet.exe [port]   (default 8118)
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Text
-Imports System.Threading
 
 Module Program
     Sub Main(args As String())

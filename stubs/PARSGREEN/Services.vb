@@ -1,6 +1,5 @@
 ' Stand-in for the SMS service that the panel uses: its three client classes, answering from the
 ' accounts and messages in PARSGREEN.xml.
-Imports System.Net
 
 Namespace PARSGREEN.API_SendSMS
 

@@ -1,6 +1,5 @@
 ' Stand-in for the SMS service that the panel uses: accounts and messages kept in one XML file,
 ' PARSGREEN.xml, beside this DLL. Location 1 holds received messages, 2 sent ones.
-Imports System.IO
 
 Namespace PARSGREEN
 

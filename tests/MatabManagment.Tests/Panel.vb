@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Reflection
-
 ''' <summary>
 ''' Runs the SMS panel as the program creates it, against the in-process SMS service stand-in
 ''' and, for a connected start, the stubs/Internet program as the web proxy.

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Matab_Managment
-
 <Collection("forms")>
 Public Class SmsPanelTests
 

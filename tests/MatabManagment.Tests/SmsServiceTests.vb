@@ -1,7 +1,3 @@
-Imports System.ServiceModel
-Imports Matab_Managment
-Imports Matab_Managment.ServiceReference1
-
 ''' <summary>Starts stubs/SmsService on a free port with the accounts the tests use.</summary>
 Public Class SmsServiceFixture
     Implements IDisposable
