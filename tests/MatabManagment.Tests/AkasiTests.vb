@@ -6,14 +6,8 @@ Public Class SqlServerFixture
     Private ReadOnly server As Process
 
     Public Sub New()
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
-        Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SqlServer.exe")
-        server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & port & " akasi akasi2014") With {
-            .UseShellExecute = False, .RedirectStandardOutput = True})
-        server.StandardOutput.ReadLine()
+        Dim port As Integer
+        server = Start("SqlServer.exe", "akasi akasi2014", port)
         ConnectionString = "Data Source=127.0.0.1," & port & ";Initial Catalog=sarmayedb;User ID=akasi;Password=akasi2014;Pooling=false"
         Akasi_2014.My.MySettings.Default("sarmayedbConnectionString") = ConnectionString
     End Sub

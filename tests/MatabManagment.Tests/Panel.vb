@@ -20,14 +20,7 @@ Friend Module Panel
     Friend Function Open(connected As Boolean) As Matab_Managment.smspanel
         If connected Then
             If internet Is Nothing Then
-                Dim probe As New TcpListener(IPAddress.Loopback, 0)
-                probe.Start()
-                internetPort = CType(probe.LocalEndpoint, IPEndPoint).Port
-                probe.Stop()
-                Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Internet.exe")
-                internet = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & internetPort) With {
-                    .UseShellExecute = False, .RedirectStandardOutput = True})
-                internet.StandardOutput.ReadLine()
+                internet = Start("Internet.exe", "", internetPort)
                 AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() internet.Kill()
             End If
             WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & internetPort)

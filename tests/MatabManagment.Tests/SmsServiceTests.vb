@@ -6,16 +6,9 @@ Public Class SmsServiceFixture
     Private ReadOnly service As Process
 
     Public Sub New()
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
-        Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SmsService.exe")
-        service = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & port &
-            " clinic:secret:10000:3000111:150 lab:pass:500:3000222:100 poor:pass:100:3000333:150 fresh:pass:1000:3000444:10" &
-            " courier:pass:1000:3000555:10 sink:pass:0:3000666:10 nurse:pass:1000:3000777:10 guard:pass:500:3000888:10") With {
-            .UseShellExecute = False, .RedirectStandardOutput = True})
-        service.StandardOutput.ReadLine()
+        Dim port As Integer
+        service = Start("SmsService.exe", "clinic:secret:10000:3000111:150 lab:pass:500:3000222:100 poor:pass:100:3000333:150 fresh:pass:1000:3000444:10" &
+            " courier:pass:1000:3000555:10 sink:pass:0:3000666:10 nurse:pass:1000:3000777:10 guard:pass:500:3000888:10", port)
         BaseUrl = "http://127.0.0.1:" & port & "/"
     End Sub
 
