@@ -5,8 +5,7 @@
 Friend Module Panel
     Friend Const Signature As String = "YOUR_SIGNATURE_KEY"
     Friend Const Number As String = "10000000000000"
-    Private internet As Process
-    Private internetPort As Integer
+    Friend InternetPort As Integer
 
     ''' <summary>Writes the SMS service's file with the seeded account and the given credit.</summary>
     Friend Sub Seed(credit As Double)
@@ -19,11 +18,7 @@ Friend Module Panel
     ''' <summary>Opens a panel; connected means the connection check reaches stubs/Internet.</summary>
     Friend Function Open(connected As Boolean) As Matab_Managment.smspanel
         If connected Then
-            If internet Is Nothing Then
-                internet = Start("Internet.exe", "", internetPort)
-                AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() internet.Kill()
-            End If
-            WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & internetPort)
+            WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & InternetPort)
         Else
             WebRequest.DefaultWebProxy = New WebProxy()
         End If
@@ -62,3 +57,15 @@ Friend Module Panel
         Return New PARSGREEN.API_MsgService.MsgService().GetMessage(Signature, location, False).Tables(0)
     End Function
 End Module
+
+''' <summary>Runs stubs/Internet for the tests of the forms, which run one after another.</summary>
+<CollectionDefinition("forms")>
+Public Class InternetFixture
+    Implements IDisposable, ICollectionFixture(Of InternetFixture)
+
+    Private ReadOnly internet As Process = Start("Internet.exe", "", InternetPort)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        internet.Kill()
+    End Sub
+End Class
