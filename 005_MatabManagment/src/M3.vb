@@ -7,9 +7,9 @@ Public Class m3
     End Sub
     Public Sub Play()
 
-        ' Relative path, resolved against the current working directory rather than the executable
-        ' folder; a missing file throws during Load.
-        Dim dt As Byte() = System.IO.File.ReadAllBytes("sound\message.WAV")
+        ' Resolved against the program's folder, whatever the current working directory is; a
+        ' missing file throws during Load.
+        Dim dt As Byte() = System.IO.File.ReadAllBytes(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sound\message.WAV"))
         AD.Play(New System.IO.MemoryStream(dt), AudioPlayMode.Background)
     End Sub
     Private Sub m2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

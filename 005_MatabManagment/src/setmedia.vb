@@ -8,8 +8,8 @@ Public Class setmedia
 
     Public Sub Play()
         Dim buf() As Byte
-        ' Relative path, resolved against the current working directory.
-        buf = File.ReadAllBytes("sound\message.WAV")
+        ' Resolved against the program's folder, not the current working directory.
+        buf = File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sound\message.WAV"))
         AD.Play(New MemoryStream(buf), AudioPlayMode.Background)
     End Sub
    

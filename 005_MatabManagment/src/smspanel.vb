@@ -73,9 +73,10 @@ Public Class smspanel
             End If
             Dim myJRead As New IO.StreamReader(OpenFileDialog1.FileName)
             Dim result1 As String = myJRead.ReadToEnd
-            ' Pieces are added as they come, with no trimming, blank removal or duplicate check.
-            ' They are appended to any numbers already in the list rather than replacing them.
-            Dim filename() As String = result1.Split(New String(Environment.NewLine, 1))
+            ' Lines end in CR LF or LF. Pieces are added as they come, with no trimming, blank
+            ' removal or duplicate check. They are appended to any numbers already in the list
+            ' rather than replacing them.
+            Dim filename() As String = result1.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
             ListBox1.Items.AddRange(filename)
             myJRead.Close()
             GroupBox1.Text = "لیست شماره ها : " & ListBox1.Items.Count
@@ -125,8 +126,9 @@ Public Class smspanel
             Dim messId() As String = Nothing
 
             ' A normal message is sent only when the signature is set, but an alert message is
-            ' sent without that check. If neither branch runs, retval keeps the value from the
-            ' previous send.
+            ' sent as a flash message without that check. If neither branch runs, nothing is sent
+            ' and retval stays 0.
+            retval = 0
             If smstype.SelectedIndex = 0 And setmedia.TextBoxSignature.Text > "" Then
                 ' Several recipients go in one comma-separated field, so "a,b" sends to two
                 ' numbers.
@@ -134,7 +136,7 @@ Public Class smspanel
 
             End If
             If smstype.SelectedIndex = 1 Then
-                retval = tre.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, smsnumber.Text.Split(","), txtsms.Text, False, String.Empty, messId1, messId)
+                retval = tre.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, smsnumber.Text.Split(","), txtsms.Text, True, String.Empty, messId1, messId)
 
             End If
 
@@ -142,7 +144,7 @@ Public Class smspanel
                 Dim messageId As Int32 = 0
             End If
             RadGroupBox1.Visible = False
-            RadDesktopAlert1.ContentText = "ارسال پیام با موفقیت انجام شد"
+            RadDesktopAlert1.ContentText = If(retval = 1, "ارسال پیام با موفقیت انجام شد", "ارسال پیام انجام نشد")
             RadDesktopAlert1.Show()
             etebar()
         End If
@@ -166,14 +168,15 @@ Public Class smspanel
             Dim messId1 As Int32 = 0
             Dim messId() As String = Nothing
 
-            ' This local retval hides the class field. Recipients are the numbers in the list.
-            Dim retval As Integer = tre.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, ListBox1.Items.Cast(Of String).ToArray(), txtsms.Text, False, String.Empty, messId1, messId)
+            ' This local retval hides the class field. Recipients are the numbers in the list; an
+            ' alert message goes as a flash message.
+            Dim retval As Integer = tre.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, ListBox1.Items.Cast(Of String).ToArray(), txtsms.Text, smstype.SelectedIndex = 1, String.Empty, messId1, messId)
             If retval = 1 AndAlso status IsNot Nothing Then
                 For i As Integer = 0 To status.Length - 1
                 Next
             End If
             RadGroupBox1.Visible = False
-            RadDesktopAlert1.ContentText = "ارسال پیام با موفقیت انجام شد"
+            RadDesktopAlert1.ContentText = If(retval = 1, "ارسال پیام با موفقیت انجام شد", "ارسال پیام انجام نشد")
             RadDesktopAlert1.Show()
             etebar()
         End If
@@ -182,8 +185,8 @@ Public Class smspanel
   
     Private Sub loadinbox()
         Try
-            ' With an empty signature nothing loads, and the loading box the caller made visible
-            ' stays on screen.
+            ' With an empty signature nothing loads: the loading box the caller made visible is
+            ' hidden and the empty-list alert is shown.
             If setmedia.TextBoxSignature.Text > "" Then
 
                 Dim tretr As New MsgService
@@ -193,7 +196,7 @@ Public Class smspanel
                 ' The column indices below assume the table has at least 14 columns. Any failure,
                 ' whether from the call or a missing column, ends in the catch and is shown as an
                 ' empty list.
-                ds = tretr.GetMessage(setmedia.TextBoxSignature.Text, "2", CheckBox1.Checked)
+                ds = tretr.GetMessage(setmedia.TextBoxSignature.Text, rest, CheckBox1.Checked)
                 Dim sd1 As DataTable = ds.Tables(0)
                 DataGridView1.DataSource = sd1
                 DataGridView1.Font = New Font("B Nazanin", 11.25)
@@ -221,6 +224,9 @@ Public Class smspanel
                 countlist.Text = DataGridView1.RowCount
                 DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
             Else
+                RadGroupBox1.Visible = False
+                RadDesktopAlert1.ContentText = "پیامی در لیست موجود نیست"
+                RadDesktopAlert1.Show()
             End If
         Catch ex As Exception
             RadGroupBox1.Visible = False
@@ -263,6 +269,9 @@ Public Class smspanel
                 countlist.Text = DataGridView1.RowCount
                 DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
             Else
+                RadGroupBox1.Visible = False
+                RadDesktopAlert1.ContentText = "پیامی در لیست موجود نیست"
+                RadDesktopAlert1.Show()
             End If
         Catch ex As Exception
             RadGroupBox1.Visible = False

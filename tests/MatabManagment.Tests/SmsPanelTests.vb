@@ -41,12 +41,15 @@ Public Class SmsPanelTests
             Assert.Equal({"09121111111", "09122222222"}, Messages(2).AsEnumerable().Select(Function(r) CStr(r("Receiver"))).ToArray())
             Assert.Equal("ارسال پیام با موفقیت انجام شد", panel.RadDesktopAlert1.ContentText)
             Assert.Equal(String.Format("{0:n2}", 760) & " ریال", panel.chargnum.Text)
+            panel.smstype.SelectedIndex = 1
+            Click(panel, panel.RadTreeView1.Nodes(0).Nodes(2))
+            Assert.Equal({False, False, True, True}, Messages(2).AsEnumerable().Select(Function(r) CBool(r("IsFlash"))).ToArray())
         End Using
     End Sub
 
     <Fact>
-    Public Sub SingleSendWithoutNumberOrTextAlertsAndSendsNothing()
-        Seed(1000)
+    Public Sub SingleSendWithoutNumberOrTextOrCreditAlertsAndSendsNothing()
+        Seed(100)
         Using panel = Open(connected:=True)
             panel.txtsms.Text = "salam"
             Click(panel, panel.RadTreeView1.Nodes(0).Nodes(2))
@@ -55,6 +58,9 @@ Public Class SmsPanelTests
             panel.txtsms.Text = ""
             Click(panel, panel.RadTreeView1.Nodes(0).Nodes(2))
             Assert.Equal("متن پیام را وارد نمائید", panel.RadDesktopAlert1.ContentText)
+            panel.txtsms.Text = "salam"
+            Click(panel, panel.RadTreeView1.Nodes(0).Nodes(2))
+            Assert.Equal("ارسال پیام انجام نشد", panel.RadDesktopAlert1.ContentText)
             Assert.Equal(0, Messages(2).Rows.Count)
         End Using
     End Sub
@@ -69,16 +75,21 @@ Public Class SmsPanelTests
             Assert.Equal("لیست شماره تلفن ها را وارد نمائید", panel.RadDesktopAlert1.ContentText)
             Assert.Equal(0, Messages(2).Rows.Count)
             panel.ListBox1.Items.AddRange({"09121111111", "09122222222", "09123333333"})
+            panel.smstype.SelectedIndex = 1
             Click(panel, panel.RadTreeView1.Nodes(0).Nodes(1))
             Assert.Equal({"09121111111", "09122222222", "09123333333"}, Messages(2).AsEnumerable().Select(Function(r) CStr(r("Receiver"))).ToArray())
+            Assert.True(Messages(2).AsEnumerable().All(Function(r) CBool(r("IsFlash"))))
             Assert.Equal("ارسال پیام با موفقیت انجام شد", panel.RadDesktopAlert1.ContentText)
+            panel.txtsms.Text = New String("a"c, 1000)
+            Click(panel, panel.RadTreeView1.Nodes(0).Nodes(1))
+            Assert.Equal("ارسال پیام انجام نشد", panel.RadDesktopAlert1.ContentText)
         End Using
     End Sub
 
     <Fact>
     Public Sub LoadedNumbersFillTheListAndCanBeRemovedOrCleared()
         Dim file = Path.Combine(Path.GetTempPath(), "numbers.txt")
-        IO.File.WriteAllText(file, "09121111111" & Environment.NewLine & "09122222222" & Environment.NewLine & "09123333333")
+        IO.File.WriteAllText(file, "09121111111" & vbCrLf & "09122222222" & vbLf & "09123333333")
         Using panel = Open(connected:=True)
             WhileModal(Of Form)(Sub() Click(panel, panel.RadTreeView1.Nodes(0).Nodes(0).Nodes(1)),
                                 Sub(dialog)
@@ -114,6 +125,8 @@ Public Class SmsPanelTests
             Assert.Equal(1, panel.DataGridView1.RowCount)
             Assert.Equal("1", panel.countlist.Text)
             Assert.Equal(Number, panel.DataGridView1.Rows(0).Cells(5).Value)
+            Click(panel, panel.RadTreeView1.Nodes(1).Nodes(2))
+            Assert.Equal("3", panel.countlist.Text)
         End Using
     End Sub
 
@@ -180,8 +193,8 @@ Public Class SmsPanelTests
     <InlineData(GetType(m2))>
     <InlineData(GetType(m3))>
     Public Sub NoticesCloseThemselves(notice As Type)
-        ' m3 reads sound\message.WAV from the folder it runs in, as the program does.
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        ' m3 reads sound\message.WAV from the program's folder, whatever the working directory.
+        Environment.CurrentDirectory = Path.GetTempPath()
         Dim form = CType(Activator.CreateInstance(notice), Form)
         form.Show()
         Dim started = DateTime.Now
