@@ -2,7 +2,7 @@
 ' RPC of sp_executesql), answering from Table.
 Public Class Session
     Private Const PacketSize As Integer = 4096
-    Private Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
+    Friend Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
     Private ReadOnly client As TcpClient
     Private ReadOnly stream As NetworkStream
     Private ReadOnly user, password As String

@@ -79,7 +79,7 @@ Public Class TokenWriter
                 Word(1)
                 [Byte](&HE7)
                 Word(&HFFFF)
-                Bytes({&H9, &H4, &HD0, &H0, &H34})
+                Bytes(Session.Collation)
             End If
             BVarChar(c)
         Next
