@@ -9,10 +9,10 @@ Public Class m3
 
         ' Resolved against the program's folder, whatever the current working directory is; a
         ' missing file throws during Load.
-        Dim dt As Byte() = System.IO.File.ReadAllBytes(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sound\message.WAV"))
-        AD.Play(New System.IO.MemoryStream(dt), AudioPlayMode.Background)
+        Dim buf As Byte() = System.IO.File.ReadAllBytes(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sound\message.WAV"))
+        AD.Play(New System.IO.MemoryStream(buf), AudioPlayMode.Background)
     End Sub
-    Private Sub m2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub m3_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Play()
         Timer1.Enabled = True
