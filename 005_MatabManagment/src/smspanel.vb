@@ -9,11 +9,10 @@ Public Class smspanel
    
     Dim test As String
     Public Sub etebar()
-        Dim retservres As New ProfileService
+        Dim profile As New ProfileService
         ' The credit is formatted with two decimals and group separators in the current culture,
         ' for example 1234567 becomes "1,234,567.00", and then the currency word is appended.
-        Dim chares As String = String.Format("{0:n2}", retservres.GetCredit(setmedia.TextBoxSignature.Text))
-        chargnum.Text = chares
+        chargnum.Text = String.Format("{0:n2}", profile.GetCredit(setmedia.TextBoxSignature.Text))
         chargnum.Text += " ریال"
     End Sub
     Private Sub smspanel_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -71,14 +70,14 @@ Public Class smspanel
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then
                 Exit Sub
             End If
-            Dim myJRead As New IO.StreamReader(OpenFileDialog1.FileName)
-            Dim result1 As String = myJRead.ReadToEnd
+            Dim reader As New IO.StreamReader(OpenFileDialog1.FileName)
+            Dim content As String = reader.ReadToEnd
             ' Lines end in CR LF or LF. Pieces are added as they come, with no trimming, blank
             ' removal or duplicate check. They are appended to any numbers already in the list
             ' rather than replacing them.
-            Dim filename() As String = result1.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
-            ListBox1.Items.AddRange(filename)
-            myJRead.Close()
+            Dim numbers() As String = content.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
+            ListBox1.Items.AddRange(numbers)
+            reader.Close()
             GroupBox1.Text = "لیست شماره ها : " & ListBox1.Items.Count
         End If
         If RadTreeView1.SelectedNode.Name = "Node4" Then
@@ -121,7 +120,7 @@ Public Class smspanel
             RadGroupBox1.Visible = True
             RadGroupBox1.Refresh()
 
-            Dim tre As New SendSMS
+            Dim smsSender As New SendSMS
             Dim messId1 As Int32 = 0
             Dim messId() As String = Nothing
 
@@ -132,11 +131,11 @@ Public Class smspanel
             If smstype.SelectedIndex = 0 And setmedia.TextBoxSignature.Text > "" Then
                 ' Several recipients go in one comma-separated field, so "a,b" sends to two
                 ' numbers.
-                retval = tre.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, smsnumber.Text.Split(","), txtsms.Text, False, String.Empty, messId1, messId)
+                retval = smsSender.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, smsnumber.Text.Split(","), txtsms.Text, False, String.Empty, messId1, messId)
 
             End If
             If smstype.SelectedIndex = 1 Then
-                retval = tre.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, smsnumber.Text.Split(","), txtsms.Text, True, String.Empty, messId1, messId)
+                retval = smsSender.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, smsnumber.Text.Split(","), txtsms.Text, True, String.Empty, messId1, messId)
 
             End If
 
@@ -164,13 +163,13 @@ Public Class smspanel
             End If
             RadGroupBox1.Visible = True
             RadGroupBox1.Refresh()
-            Dim tre As New SendSMS
+            Dim smsSender As New SendSMS
             Dim messId1 As Int32 = 0
             Dim messId() As String = Nothing
 
             ' This local retval hides the class field. Recipients are the numbers in the list; an
             ' alert message goes as a flash message.
-            Dim retval As Integer = tre.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, ListBox1.Items.Cast(Of String).ToArray(), txtsms.Text, smstype.SelectedIndex = 1, String.Empty, messId1, messId)
+            Dim retval As Integer = smsSender.SendGroupSMS(setmedia.TextBoxSignature.Text, setmedia.smsnum.Text, ListBox1.Items.Cast(Of String).ToArray(), txtsms.Text, smstype.SelectedIndex = 1, String.Empty, messId1, messId)
             If retval = 1 AndAlso status IsNot Nothing Then
                 For i As Integer = 0 To status.Length - 1
                 Next
@@ -189,16 +188,15 @@ Public Class smspanel
             ' hidden and the empty-list alert is shown.
             If setmedia.TextBoxSignature.Text > "" Then
 
-                Dim tretr As New MsgService
+                Dim messageService As New MsgService
 
                 Dim ds As DataSet
 
                 ' The column indices below assume the table has at least 14 columns. Any failure,
                 ' whether from the call or a missing column, ends in the catch and is shown as an
                 ' empty list.
-                ds = tretr.GetMessage(setmedia.TextBoxSignature.Text, rest, CheckBox1.Checked)
-                Dim sd1 As DataTable = ds.Tables(0)
-                DataGridView1.DataSource = sd1
+                ds = messageService.GetMessage(setmedia.TextBoxSignature.Text, rest, CheckBox1.Checked)
+                DataGridView1.DataSource = ds.Tables(0)
                 DataGridView1.Font = New Font("B Nazanin", 11.25)
                 DataGridView1.Columns(0).Visible = False
                 DataGridView1.Columns(2).Visible = False
@@ -240,14 +238,13 @@ Public Class smspanel
         Try
             If setmedia.TextBoxSignature.Text > "" Then
 
-                Dim tretr As New MsgService
+                Dim messageService As New MsgService
 
                 Dim ds As DataSet
 
 
-                ds = tretr.GetMessage(setmedia.TextBoxSignature.Text, "1", CheckBox1.Checked)
-                Dim sd1 As DataTable = ds.Tables(0)
-                DataGridView1.DataSource = sd1
+                ds = messageService.GetMessage(setmedia.TextBoxSignature.Text, "1", CheckBox1.Checked)
+                DataGridView1.DataSource = ds.Tables(0)
                 DataGridView1.Font = New Font("B Nazanin", 11.25)
                 DataGridView1.Columns(0).Visible = False
                 DataGridView1.Columns(2).Visible = False
