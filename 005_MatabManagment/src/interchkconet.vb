@@ -6,22 +6,22 @@ Module interchkconet
     ''' False. Only a 200 response yields True.
     ''' </summary>
     Function GotInternet() As Boolean
-        Dim tmp As Boolean = False
+        Dim connected As Boolean = False
         Try
             Dim objRequest As HttpWebRequest = CType(WebRequest.Create("http://www.bing.com"), HttpWebRequest)
             Dim objResponse As HttpWebResponse = CType(objRequest.GetResponse, HttpWebResponse)
             objRequest.Abort()
             If objResponse.StatusCode = HttpStatusCode.OK Then
-                tmp = True
+                connected = True
             End If
         Catch ex As WebException
-            tmp = False
+            connected = False
         Catch ex As Exception
-            tmp = False
+            connected = False
         End Try
 
 
-        Return tmp
+        Return connected
 
     End Function
 
